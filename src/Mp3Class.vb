@@ -94,11 +94,14 @@ Public Class Mp3Class
         Dim mono As Boolean = (Header(3) >> 6) = 3
         Dim xing As Integer = pos + 4 + If(Version = 1, If(mono, 17, 32), If(mono, 9, 17)) + If(GetProtection(), 2, 0)
         Dim audioBytes As Long = audioEnd - pos
-        If xing + 12 <= audioEnd AndAlso Latin1.GetString(data, xing, 4) = "Xing" AndAlso (data(xing + 7) And 1) <> 0 Then
-            Dim frames As Long = CLng(data(xing + 8)) << 24 Or CLng(data(xing + 9)) << 16 Or CLng(data(xing + 10)) << 8 Or data(xing + 11)
+        Dim frames As Long = 0
+        If xing + 12 <= audioEnd AndAlso Latin1.GetString(data, xing, 4) = "Xing" Then
             VBR = True
+            If (data(xing + 7) And 1) <> 0 Then frames = CLng(data(xing + 8)) << 24 Or CLng(data(xing + 9)) << 16 Or CLng(data(xing + 10)) << 8 Or data(xing + 11)
+        End If
+        If frames > 0 Then
             Duration = CInt(frames * samples \ Frequency)
-            If frames > 0 Then Bitrate = CInt(audioBytes * 8 * Frequency \ (frames * samples))
+            Bitrate = CInt(audioBytes * 8 * Frequency \ (frames * samples))
         Else
             Duration = CInt(audioBytes * 8 \ Bitrate)
         End If
