@@ -21,7 +21,7 @@ Public Class ID3v2
     ''' "ID3", version and revision bytes under 255, flags and a four-byte syncsafe size; Nothing
     ''' where the stream does not begin with that.
     ''' </summary>
-    Private Shared Function ReadHeader(ByVal fs As Stream) As Byte()
+    Friend Shared Function ReadHeader(ByVal fs As Stream) As Byte()
         Dim header(9) As Byte
         If fs.Read(header, 0, 10) < 10 OrElse header(0) <> 73 OrElse header(1) <> 68 OrElse header(2) <> 51 Then Return Nothing
         If header(3) = 255 OrElse header(4) = 255 Then Return Nothing
@@ -31,7 +31,7 @@ Public Class ID3v2
         Return header
     End Function
 
-    Private Shared Function Size(ByVal data() As Byte, ByVal offset As Integer, ByVal syncsafe As Boolean) As Integer
+    Friend Shared Function Size(ByVal data() As Byte, ByVal offset As Integer, ByVal syncsafe As Boolean) As Integer
         Dim bits As Integer = If(syncsafe, 7, 8)
         Dim value As Integer = 0
         For i As Integer = offset To offset + 3

@@ -71,9 +71,10 @@ Public Class Mp3Class
 
         'přeskočím ID3v2 tag na začátku souboru (hlavička 10 bajtů, velikost syncsafe, patička 10)
         Dim start As Integer = 0
-        If data.Length >= 10 AndAlso data(0) = 73 AndAlso data(1) = 68 AndAlso data(2) = 51 Then
-            start = 10 + ((data(6) And 127) << 21 Or (data(7) And 127) << 14 Or (data(8) And 127) << 7 Or (data(9) And 127))
-            If (data(5) And 16) <> 0 Then start += 10
+        Dim tagHeader() As Byte = ID3v2.ReadHeader(New MemoryStream(data))
+        If tagHeader IsNot Nothing Then
+            start = 10 + ID3v2.Size(tagHeader, 6, True)
+            If (tagHeader(5) And 16) <> 0 Then start += 10
         End If
         Dim pos As Integer = start
         Do While pos + 3 < audioEnd AndAlso Not IsFrameHeader(data, pos)
