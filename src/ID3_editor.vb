@@ -33,8 +33,8 @@ Public Class ID3_editor
         Dim Fi As FileInfo
         Fi = New FileInfo(OpenFileDialog.FileName)
 
-        ' Only an extension of exactly ".mp3" is written. Any other file returns with no message.
-        If Fi.Extension = ".mp3" Then
+        ' Only an extension of ".mp3", in any case, is written. Any other file returns with no message.
+        If Fi.Extension.ToLower = ".mp3" Then
 
             Try
 
@@ -72,16 +72,18 @@ Public Class ID3_editor
 
     Private Sub Button6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles open_file_button.Click
         'Otevřít a začíst soubor()
+        Dim ShownFile As String = OpenFileDialog.FileName
         If OpenFileDialog.ShowDialog = Windows.Forms.DialogResult.OK Then
             Dim Fi As New FileInfo(OpenFileDialog.FileName)
-            If Fi.Extension = ".mp3" Then
+            If Fi.Extension.ToLower = ".mp3" Then
 
                 ' Declared outside the Try so it can be read after it. Code past the Try runs only
                 ' when both readers loaded without an exception.
                 Dim LoadId3v2 As ID3v2
 
                 ' Any failure shows a message and returns before the fields below are cleared, so
-                ' the form keeps showing the previously opened file.
+                ' the form keeps showing the previously opened file, and the dialog points at it
+                ' again for the edit button.
                 Try
                     'Načtu triedu Mp3 Meta
                     CurrentMp3 = New Mp3Class(OpenFileDialog.FileName)
@@ -93,6 +95,7 @@ Public Class ID3_editor
 
                 Catch ex As Exception 'Nesou-li se s triedou LoadID3v2 manipulovat tak je v tu chvíli iniciován ERROR!
                     MsgBox(ex.Message)
+                    OpenFileDialog.FileName = ShownFile
                     Return 'Pokud došlo k chybě, exit 
                 End Try
 
@@ -190,7 +193,7 @@ Public Class ID3_editor
                 Me.lblChannelModeT.Text = ((CurrentMp3.GetChannelMode).ToString)
                 Me.lblCopyRightT.Text = ((CurrentMp3.GetCopyRight).ToString)
 
-            ElseIf Fi.Extension = ".wma" Then
+            ElseIf Fi.Extension.ToLower = ".wma" Then
                 'Pokud někdo vybere wma soubor
 
                 'MPEG info vyplním text

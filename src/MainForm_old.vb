@@ -43,12 +43,13 @@ Public Class MainForm_old
         ProgressBar1.Value = 0
         For Each Soubor In MixFolder.GetFiles()
             ProgressBar1.Value = ProgressBar1.Value + 1
-            ' The comparison is case-sensitive, so only a lower-case ".mp3" extension is listed.
-            ' The sort uses the same filter, so it works on the same files.
-            If Soubor.Extension = ".mp3" Then
+            ' The comparison ignores case, so ".MP3" is listed too. The sort uses the same
+            ' filter, so it works on the same files.
+            If Soubor.Extension.ToLower = ".mp3" Then
                 Dim item As ListViewItem = Soubory.Items.Add(Soubor.Name)
                 item.SubItems.Add(Soubor.Length.ToString)
-                ' If reading the ID3v1 tag fails, the row keeps only the name and size.
+                ' If reading the ID3v1 tag fails, the row gets empty tag cells after the name and
+                ' size, so the ID3v2 answer stays in its own column.
                 Try
                     Dim mp3 As New Mp3Class(Soubor.FullName)
                     ' ProgressBar2 shows the stages of one file out of its default maximum of 100,
@@ -60,6 +61,7 @@ Public Class MainForm_old
                     ProgressBar2.Value = 50
                     item.SubItems.Add(mp3.ID3v1.Album.Trim)
                 Catch
+                    item.SubItems.AddRange(New String() {"", "", ""})
                 End Try
                 Try
                     ProgressBar2.Value = 65
@@ -204,13 +206,16 @@ Public Class MainForm_old
         StartSortingToolStripMenuItem.Enabled = False
         Dim Soubor As System.IO.FileInfo
         Dim SoubEnd, SoubStart As String
+        Dim Unsorted As Integer = 0
         ' MixFolder is set only by opening a folder, and the Start controls are enabled only after
         ' that, so it is set here.
         ProgressBar1.Maximum = MixFolder.GetFiles.GetLength(0)
         ProgressBar1.Value = 0
         For Each Soubor In MixFolder.GetFiles()
             ProgressBar1.Value = ProgressBar1.Value + 1
-            If Soubor.Extension = ".mp3" Then
+            If Soubor.Extension.ToLower = ".mp3" Then
+                ' Counted as unsorted until its move or copy succeeds.
+                Unsorted += 1
                 Try
                     Dim mp3 As New Mp3Class(Soubor.FullName)
                     Dim Interpret As String = mp3.ID3v1.Artist.Trim
@@ -253,19 +258,20 @@ Public Class MainForm_old
                     ' A move takes the file out of the mix folder. A copy leaves it, so a second
                     ' run copies it again.
                     If SortingProc = 1 Then
-                        ' If the target already exists, MoveTo and CopyTo throw. The empty Catch
-                        ' then skips the file and leaves it where it was.
+                        ' If the target already exists, MoveTo and CopyTo throw. The Catch then
+                        ' skips the file, leaves it where it was and the report counts it.
                         Soubor.MoveTo(SoubEnd)
                     Else
                         Soubor.CopyTo(SoubEnd)
                     End If
+                    Unsorted -= 1
                     ProgressBar2.Value = 100
                 Catch
                 End Try
             End If
         Next Soubor
         Me.Text = "Mp3 sorter 1.2.1 - GalviNia's Soft. - (Read: " & MixFolderName & ")"
-        MessageBox.Show("Report: Your mp3 files was sorted", "Finished", MessageBoxButtons.OK, MessageBoxIcon.Information)
+        MessageBox.Show(If(Unsorted = 0, "Report: Your mp3 files was sorted", "Report: " & Unsorted & " of your mp3 files could not be sorted"), "Finished", MessageBoxButtons.OK, MessageBoxIcon.Information)
         StartToolStripMenuItem.Enabled = True
         start_button.Enabled = True
         StartSortingToolStripMenuItem.Enabled = True
@@ -314,7 +320,7 @@ Public Class MainForm_old
 
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles advanced_btn.Click
         ContextMenuStrip1.Show()
-        ContextMenuStrip1.Left = advanced_btn.Left
-        ContextMenuStrip1.Top = advanced_btn.Top
+        ContextMenuStrip1.Left = PointToScreen(advanced_btn.Location).X
+        ContextMenuStrip1.Top = PointToScreen(advanced_btn.Location).Y
     End Sub
 End Class

@@ -1,20 +1,21 @@
 Public Class EditorTests
 
-    ''' <summary>Presses Open file with the dialog's file name set, as a user picks the file.</summary>
+    ''' <summary>Presses Open file and types the file name into the open dialog, as a user picks the file.</summary>
     Private Shared Function OpenFile(ByVal editor As ID3_editor, ByVal file As String) As List(Of String)
-        editor.OpenFileDialog.FileName = file
+        Dim nameBox = GetType(FileDialog).GetField("fileNameComboBox", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
         Return Dialogs.Run(AddressOf editor.open_file_button.PerformClick,
                            Function(dialog)
                                If dialog.AcceptButton Is Nothing Then Return False
+                               CType(nameBox.GetValue(editor.OpenFileDialog), ComboBox).Text = file
                                dialog.AcceptButton.PerformClick()
                                Return True
                            End Function)
     End Function
 
-    Private Shared Function OpenTagged() As ID3_editor
+    Private Shared Function OpenTagged(Optional ByVal name As String = "song.mp3") As ID3_editor
         Dim editor As New ID3_editor
         editor.Show()
-        OpenFile(editor, Save(NewFolder(), "song.mp3", Tagged("Song", "Artist", "Album")))
+        OpenFile(editor, Save(NewFolder(), name, Tagged("Song", "Artist", "Album")))
         Return editor
     End Function
 
@@ -53,12 +54,18 @@ Public Class EditorTests
     End Sub
 
     <Fact>
-    Public Sub OpeningMp3WithoutFrameShowsErrorAndKeepsPreviousFile()
-        Dim editor As ID3_editor = OpenTagged()
+    Public Sub OpeningMp3WithoutFrameShowsErrorAndUpdateStillWritesThePreviousFile()
+        Dim editor As ID3_editor = OpenTagged("SONG.MP3")
+        Dim shown As String = editor.OpenFileDialog.FileName
         Dim broken As String = Save(NewFolder(), "broken.mp3", ID3v1("Title", "Other", "Album"))
         Dim messages = OpenFile(editor, broken)
         Assert.Equal({"No MPEG audio frame header found in " & broken}, messages)
         Assert.Equal({"Artist", "Artist v2", "128 Kbits/sec"}, {editor.artist_1_box.Text, editor.artist_2_box.Text, editor.lblBitrateT.Text})
+
+        editor.artist_1_box.Text = "New Artist"
+        editor.Button1.PerformClick()
+        Assert.Equal(ID3v1("Title", "Other", "Album"), System.IO.File.ReadAllBytes(broken))
+        Assert.Equal(ID3v1("Song", "New Artist", "Album", "kept"), System.IO.File.ReadAllBytes(shown).Skip(Tagged("Song", "Artist", "Album").Length - 128))
         editor.Close()
     End Sub
 

@@ -34,16 +34,18 @@ Public Class MainFormTests
         Dim mix As String = NewFolder()
         Save(mix, "a.mp3", Tagged("Song", "Artist", "Album"))
         Dim onlyV1 As Byte() = Concat(Frames(Mpeg1Header, 417, 10), ID3v1("Other", "Band", "Record"))
-        Save(mix, "b.mp3", onlyV1)
+        Save(mix, "B.MP3", onlyV1)
+        Save(mix, "c.mp3", ID3v1("No", "Audio", "Frame"))
         Save(mix, "notes.txt", New Byte() {1, 2, 3})
         Dim messages As List(Of String) = Nothing
         Dim form As MainForm_old = OpenFolder(mix, messages)
 
-        Assert.Equal(2, form.Soubory.Items.Count)
+        Assert.Equal(3, form.Soubory.Items.Count)
         Dim rows = form.Soubory.Items.Cast(Of ListViewItem).Select(Function(row) String.Join("|", row.SubItems.Cast(Of ListViewItem.ListViewSubItem).Select(Function(cell) cell.Text))).ToArray
         Assert.Equal("a.mp3|" & Tagged("Song", "Artist", "Album").Length & "|Artist|Song|Album|Yes", rows(0))
-        Assert.Equal("b.mp3|" & onlyV1.Length & "|Band|Other|Record|No", rows(1))
-        Assert.Equal({"In folder " & mix & " is 3 files. Now, you can start sorting or edit some tags."}, messages)
+        Assert.Equal("B.MP3|" & onlyV1.Length & "|Band|Other|Record|No", rows(1))
+        Assert.Equal("c.mp3|128||||No", rows(2))
+        Assert.Equal({"In folder " & mix & " is 4 files. Now, you can start sorting or edit some tags."}, messages)
         Assert.True(form.StartToolStripMenuItem.Enabled AndAlso form.start_button.Enabled AndAlso form.StartSortingToolStripMenuItem.Enabled)
         form.Close()
     End Sub
@@ -56,7 +58,7 @@ Public Class MainFormTests
         Directory.CreateDirectory(mix)
         Directory.CreateDirectory(sorted)
         Save(mix, "1.mp3", Tagged("Song", "Artist", "Album"))
-        Save(mix, "2.mp3", Concat(Frames(Mpeg1Header, 417, 10), ID3v1("Lonely", "", "")))
+        Save(mix, "2.MP3", Concat(Frames(Mpeg1Header, 417, 10), ID3v1("Lonely", "", "")))
         Save(mix, "3.mp3", Concat(Frames(Mpeg1Header, 417, 10), ID3v1("", "Artist", "Album")))
         Save(mix, "4.mp3", Concat(Frames(Mpeg1Header, 417, 10), ID3v1("..\..\..\x", "Evil", "Evil")))
         Dim form As MainForm_old = OpenFolder(mix)
