@@ -42,7 +42,7 @@ Partial Class MainForm_old
         Me.ToolStripSeparator5 = New System.Windows.Forms.ToolStripSeparator
         Me.AboutToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.ContextMenuStrip1 = New System.Windows.Forms.ContextMenuStrip(Me.components)
-        Me.ToolStripMenuItem1 = New System.Windows.Forms.ToolStripMenuItem
+        Me.OpenFolderToolStripMenuItem1 = New System.Windows.Forms.ToolStripMenuItem
         Me.StartSortingToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.ToolStripSeparator6 = New System.Windows.Forms.ToolStripSeparator
         Me.SettingsToolStripMenuItem1 = New System.Windows.Forms.ToolStripMenuItem
@@ -216,16 +216,16 @@ Partial Class MainForm_old
         '
         'ContextMenuStrip1
         '
-        Me.ContextMenuStrip1.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.ToolStripMenuItem1, Me.StartSortingToolStripMenuItem, Me.ToolStripSeparator6, Me.SettingsToolStripMenuItem1, Me.AboutToolStripMenuItem1, Me.ToolStripSeparator7, Me.ExitProgramToolStripMenuItem})
+        Me.ContextMenuStrip1.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.OpenFolderToolStripMenuItem1, Me.StartSortingToolStripMenuItem, Me.ToolStripSeparator6, Me.SettingsToolStripMenuItem1, Me.AboutToolStripMenuItem1, Me.ToolStripSeparator7, Me.ExitProgramToolStripMenuItem})
         Me.ContextMenuStrip1.Name = "ContextMenuStrip1"
         Me.ContextMenuStrip1.Size = New System.Drawing.Size(147, 126)
         '
-        'ToolStripMenuItem1
+        'OpenFolderToolStripMenuItem1
         '
-        Me.ToolStripMenuItem1.Image = My.Resources.Resources.open
-        Me.ToolStripMenuItem1.Name = "ToolStripMenuItem1"
-        Me.ToolStripMenuItem1.Size = New System.Drawing.Size(146, 22)
-        Me.ToolStripMenuItem1.Text = "Open folder"
+        Me.OpenFolderToolStripMenuItem1.Image = My.Resources.Resources.open
+        Me.OpenFolderToolStripMenuItem1.Name = "OpenFolderToolStripMenuItem1"
+        Me.OpenFolderToolStripMenuItem1.Size = New System.Drawing.Size(146, 22)
+        Me.OpenFolderToolStripMenuItem1.Text = "Open folder"
         '
         'StartSortingToolStripMenuItem
         '
@@ -487,7 +487,7 @@ Partial Class MainForm_old
     Friend WithEvents ToolStripSeparator6 As System.Windows.Forms.ToolStripSeparator
     Friend WithEvents AboutToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ToolStripSeparator7 As System.Windows.Forms.ToolStripSeparator
-    Friend WithEvents ToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents OpenFolderToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents DonateToProducerToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents advanced_btn As System.Windows.Forms.Button
 

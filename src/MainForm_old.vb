@@ -172,10 +172,9 @@ Public Class MainForm_old
     End Sub
 
     ''' <summary>
-    ''' This handler is bound to StartToolStripMenuItem.Click, so the menu, tray item and button all
-    ''' run one sort.
+    ''' The menu, tray item and button all run one sort.
     ''' </summary>
-    Private Sub ToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles StartToolStripMenuItem.Click
+    Private Sub StartToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles StartToolStripMenuItem.Click
         start_button_Click(Nothing, New System.EventArgs)
     End Sub
 
@@ -183,7 +182,7 @@ Public Class MainForm_old
         System.Diagnostics.Process.Start("http://soft.example")
     End Sub
 
-    Private Sub NotifyIcon1_MouseClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles NotifyIcon1.MouseDoubleClick
+    Private Sub NotifyIcon1_MouseDoubleClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles NotifyIcon1.MouseDoubleClick
         NotifyIcon1.Visible = True
         NotifyIcon1.Text = "Mp3 Sorter"
         NotifyIcon1.BalloonTipTitle = "Mp3 Sorter"
@@ -306,7 +305,7 @@ Public Class MainForm_old
         start_button_Click(Nothing, New System.EventArgs)
     End Sub
 
-    Private Sub ToolStripMenuItem1_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem1.Click
+    Private Sub OpenFolderToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles OpenFolderToolStripMenuItem1.Click
         OpenFolderToolStripMenuItem_Click(Nothing, New System.EventArgs)
     End Sub
 
@@ -318,7 +317,7 @@ Public Class MainForm_old
         System.Diagnostics.Process.Start("http://soft.example")
     End Sub
 
-    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles advanced_btn.Click
+    Private Sub advanced_btn_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles advanced_btn.Click
         ContextMenuStrip1.Show()
         ContextMenuStrip1.Left = PointToScreen(advanced_btn.Location).X
         ContextMenuStrip1.Top = PointToScreen(advanced_btn.Location).Y
