@@ -65,8 +65,8 @@ Partial Class ID3_editor
         Me.LinkLabel1 = New System.Windows.Forms.LinkLabel
         Me.Label11 = New System.Windows.Forms.Label
         Me.Label10 = New System.Windows.Forms.Label
-        Me.Button1 = New System.Windows.Forms.Button
-        Me.Button2 = New System.Windows.Forms.Button
+        Me.update_button = New System.Windows.Forms.Button
+        Me.cancel_button = New System.Windows.Forms.Button
         Me.undo_changes_button = New System.Windows.Forms.Button
         Me.path_box = New System.Windows.Forms.TextBox
         Me.open_file_button = New System.Windows.Forms.Button
@@ -580,24 +580,24 @@ Partial Class ID3_editor
         Me.Label10.TabIndex = 0
         Me.Label10.Text = "About ID3 Tag Editor plugin"
         '
-        'Button1
+        'update_button
         '
-        Me.Button1.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Bold)
-        Me.Button1.Location = New System.Drawing.Point(7, 379)
-        Me.Button1.Name = "Button1"
-        Me.Button1.Size = New System.Drawing.Size(75, 23)
-        Me.Button1.TabIndex = 2
-        Me.Button1.Text = "&Update"
-        Me.Button1.UseVisualStyleBackColor = True
+        Me.update_button.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Bold)
+        Me.update_button.Location = New System.Drawing.Point(7, 379)
+        Me.update_button.Name = "update_button"
+        Me.update_button.Size = New System.Drawing.Size(75, 23)
+        Me.update_button.TabIndex = 2
+        Me.update_button.Text = "&Update"
+        Me.update_button.UseVisualStyleBackColor = True
         '
-        'Button2
+        'cancel_button
         '
-        Me.Button2.Location = New System.Drawing.Point(88, 379)
-        Me.Button2.Name = "Button2"
-        Me.Button2.Size = New System.Drawing.Size(75, 23)
-        Me.Button2.TabIndex = 3
-        Me.Button2.Text = "&Cancel"
-        Me.Button2.UseVisualStyleBackColor = True
+        Me.cancel_button.Location = New System.Drawing.Point(88, 379)
+        Me.cancel_button.Name = "cancel_button"
+        Me.cancel_button.Size = New System.Drawing.Size(75, 23)
+        Me.cancel_button.TabIndex = 3
+        Me.cancel_button.Text = "&Cancel"
+        Me.cancel_button.UseVisualStyleBackColor = True
         '
         'undo_changes_button
         '
@@ -643,8 +643,8 @@ Partial Class ID3_editor
         Me.Controls.Add(Me.open_file_button)
         Me.Controls.Add(Me.path_box)
         Me.Controls.Add(Me.SplitContainer1)
-        Me.Controls.Add(Me.Button1)
-        Me.Controls.Add(Me.Button2)
+        Me.Controls.Add(Me.update_button)
+        Me.Controls.Add(Me.cancel_button)
         Me.Icon = CType(resources.GetObject("$this.Icon"), System.Drawing.Icon)
         Me.MaximizeBox = False
         Me.MaximumSize = New System.Drawing.Size(570, 440)
@@ -668,8 +668,8 @@ Partial Class ID3_editor
     Friend WithEvents SplitContainer1 As System.Windows.Forms.SplitContainer
     Friend WithEvents idv1_checkbox As System.Windows.Forms.CheckBox
     Friend WithEvents idv2_checkbox As System.Windows.Forms.CheckBox
-    Friend WithEvents Button1 As System.Windows.Forms.Button
-    Friend WithEvents Button2 As System.Windows.Forms.Button
+    Friend WithEvents update_button As System.Windows.Forms.Button
+    Friend WithEvents cancel_button As System.Windows.Forms.Button
     Friend WithEvents undo_changes_button As System.Windows.Forms.Button
     Friend WithEvents Label1 As System.Windows.Forms.Label
     Friend WithEvents Label2 As System.Windows.Forms.Label

@@ -25,7 +25,7 @@ Public Class ID3_editor
     End Sub
 
 
-    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
+    Private Sub update_button_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles update_button.Click
         'Edit button
 
         If OpenFileDialog.FileName = "" Then Return
@@ -60,17 +60,17 @@ Public Class ID3_editor
     ''' <summary>
     ''' Setting DialogResult lets a caller using ShowDialog see Cancel.
     ''' </summary>
-    Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
+    Private Sub cancel_button_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cancel_button.Click
         'zrušit okno
         Me.DialogResult = Windows.Forms.DialogResult.Cancel
         Me.Close()
     End Sub
 
-    Private Sub OpenFileDialog1_FileOk(ByVal sender As System.Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles OpenFileDialog.FileOk
+    Private Sub OpenFileDialog_FileOk(ByVal sender As System.Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles OpenFileDialog.FileOk
 
     End Sub
 
-    Private Sub Button6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles open_file_button.Click
+    Private Sub open_file_button_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles open_file_button.Click
         'Otevřít a začíst soubor()
         Dim ShownFile As String = OpenFileDialog.FileName
         If OpenFileDialog.ShowDialog = Windows.Forms.DialogResult.OK Then
@@ -240,7 +240,7 @@ Public Class ID3_editor
     ''' The ID3v1 checkbox controls editing of the ID3v1 boxes and the "&gt;&gt;" button, which
     ''' copies ID3v1 into ID3v2.
     ''' </summary>
-    Private Sub CheckBox1_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles idv1_checkbox.CheckedChanged
+    Private Sub idv1_checkbox_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles idv1_checkbox.CheckedChanged
         If Me.idv1_checkbox.Checked = True Then
             'Pokud je true, tak používám ID3v1
             Me.artist_1_box.ReadOnly = False
@@ -261,7 +261,7 @@ Public Class ID3_editor
     End Sub
 
 
-    Private Sub CheckBox2_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles idv2_checkbox.CheckedChanged
+    Private Sub idv2_checkbox_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles idv2_checkbox.CheckedChanged
         If Me.idv2_checkbox.Checked = True Then
             'Pokud je true, tak používám ID3v2
             Me.artist_2_box.ReadOnly = False
@@ -282,7 +282,7 @@ Public Class ID3_editor
     ''' The ID3v2 checkbox is ticked before copying so its boxes become editable. Only artist, album
     ''' and title are copied.
     ''' </summary>
-    Private Sub Button5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CopyFromV1_button.Click
+    Private Sub CopyFromV1_button_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CopyFromV1_button.Click
         'Zkopírování dat z ID3v1 do ID3v2
         'nastavím ID3v2 jako používané
         Me.idv2_checkbox.Checked = True

@@ -33,7 +33,7 @@ Public Class EditorTests
         editor.CopyToV1_button.PerformClick()
         Assert.Equal({"Artist v2", "Album v2", "Song v2"}, {editor.artist_1_box.Text, editor.album_1_box.Text, editor.song_1_box.Text})
         editor.artist_1_box.Text = "New Artist"
-        editor.Button1.PerformClick()
+        editor.update_button.PerformClick()
 
         Dim after As Byte() = System.IO.File.ReadAllBytes(file)
         Assert.Equal(before.Take(before.Length - 128), after.Take(after.Length - 128))
@@ -63,7 +63,7 @@ Public Class EditorTests
         Assert.Equal({"Artist", "Artist v2", "128 Kbits/sec"}, {editor.artist_1_box.Text, editor.artist_2_box.Text, editor.lblBitrateT.Text})
 
         editor.artist_1_box.Text = "New Artist"
-        editor.Button1.PerformClick()
+        editor.update_button.PerformClick()
         Assert.Equal(ID3v1("Title", "Other", "Album"), System.IO.File.ReadAllBytes(broken))
         Assert.Equal(ID3v1("Song", "New Artist", "Album", "kept"), System.IO.File.ReadAllBytes(shown).Skip(Tagged("Song", "Artist", "Album").Length - 128))
         editor.Close()
