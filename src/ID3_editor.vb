@@ -19,7 +19,6 @@ Public Class ID3_editor
         LinkLabel1.Links(LinkLabel1.Links.IndexOf(e.Link)).Visited = True
 
         'Otevřu nastavený prohlížeč
-        Dim target As String = e.Link.LinkData
         ' Process.Start with an http address opens it in the default browser.
         System.Diagnostics.Process.Start("http://soft.taldevio.eu")
     End Sub
@@ -176,22 +175,22 @@ Public Class ID3_editor
 
                 'MPEG info vyplním text
 
-                Me.lblMPEGTypeT.Text = ((CurrentMp3.GetMPEGType).ToString)
-                Me.lblLayerT.Text = ((CurrentMp3.GetLayer).ToString)
-                Me.lblProtectionT.Text = ((CurrentMp3.GetProtection).ToString)
+                Me.lblMPEGTypeT.Text = CurrentMp3.GetMPEGType
+                Me.lblLayerT.Text = CurrentMp3.GetLayer
+                Me.lblProtectionT.Text = CurrentMp3.GetProtection.ToString
                 If CurrentMp3.IsVBR = False Then
                     Me.lblMp3TypeT.Text = "Constant Bitrate"
                 Else
                     Me.lblMp3TypeT.Text = "Variable Bitrate"
                 End If
-                ' Val returns a Double, so the result is not rounded: 128000 gives "128 Kbits/sec"
-                ' and 128500 gives "128.5 Kbits/sec". A string Val cannot parse shows as 0.
-                Me.lblBitrateT.Text = CStr(Val(CurrentMp3.GetBitrate) / 1000) + " Kbits/sec"
-                Me.lblDurationStringT.Text = (CurrentMp3.GetDurationString)
+                ' / returns a Double, so the result is not rounded: 128000 gives "128 Kbits/sec"
+                ' and 128500 gives "128.5 Kbits/sec".
+                Me.lblBitrateT.Text = CStr(CurrentMp3.GetBitrate / 1000) + " Kbits/sec"
+                Me.lblDurationStringT.Text = CurrentMp3.GetDurationString
                 Me.lblDurationT.Text = CStr(CurrentMp3.GetDuration) + " Sec"
                 Me.lblFrequencyT.Text = CStr(CurrentMp3.GetSamplingRateFreq) + " Hz"
-                Me.lblChannelModeT.Text = ((CurrentMp3.GetChannelMode).ToString)
-                Me.lblCopyRightT.Text = ((CurrentMp3.GetCopyRight).ToString)
+                Me.lblChannelModeT.Text = CurrentMp3.GetChannelMode
+                Me.lblCopyRightT.Text = CurrentMp3.GetCopyRight.ToString
 
             ElseIf Fi.Extension.ToLower = ".wma" Then
                 'Pokud někdo vybere wma soubor

@@ -70,9 +70,9 @@ Public Class MainForm_old
                     TestID3v2.isID3v2Tag(Soubor.FullName)
                     ' A value of 0 shows "Yes" and 1 shows "No". Any other value adds no cell.
                     If TestID3v2.IsID3v2 = 0 Then
-                        item.SubItems.Add(6).Text = "Yes"
+                        item.SubItems.Add("Yes")
                     ElseIf TestID3v2.IsID3v2 = 1 Then
-                        item.SubItems.Add(6).Text = "No"
+                        item.SubItems.Add("No")
                     End If
                     ProgressBar2.Value = 80
                 Catch
@@ -112,7 +112,6 @@ Public Class MainForm_old
 
     Private Sub LinkLabel1_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLabel1.LinkClicked
         LinkLabel1.Links.Item(LinkLabel1.Links.IndexOf(e.Link)).Visited = True
-        Dim url As String = CStr(e.Link.LinkData)
         System.Diagnostics.Process.Start("http://soft.example")
     End Sub
 
